@@ -787,5 +787,618 @@ Partial Public Class admin_featureaccess_default_aspx
 
     End Function
 
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control188() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                 <br /><br />" & vbCrLf & _
+            "                              </div>" & vbCrLf & vbCrLf & _
+            "                            </fieldset>" & vbCrLf & _
+            "                            " & vbCrLf & _
+            "                            <br />" & vbCrLf & _
+            "                    </div>" & vbCrLf & _
+            "                ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49521, 240, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlRemoteSessionsPage() As Global.Telerik.Web.UI.RadPageView
+
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+        __ctrl = New Global.Telerik.Web.UI.RadPageView()
+
+        Me.RemoteSessionsPage = __ctrl
+        CType(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
+        CType(__ctrl, Global.System.Web.UI.Control).ID = "RemoteSessionsPage"
+        Dim __t As Global.System.Web.UI.LiteralControl
+        __t = Me.__BuildControl__control172()
+
+        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+
+        __parser.AddParsedSubObject(__t)
+
+        Dim __t1 As Global.System.Web.UI.WebControls.LinkButton
+        __t1 = Me.__BuildControlClientRSLLauncherButton()
+        __parser.AddParsedSubObject(__t1)
+
+        Dim __t2 As Global.System.Web.UI.LiteralControl
+        __t2 = Me.__BuildControl__control173()
+        __parser.AddParsedSubObject(__t2)
+
+        Dim __t3 As Global.System.Web.UI.WebControls.LinkButton
+        __t3 = Me.__BuildControlWebRSLLauncherButton()
+        __parser.AddParsedSubObject(__t3)
+
+        Dim __t4 As Global.System.Web.UI.LiteralControl
+        __t4 = Me.__BuildControl__control174()
+        __parser.AddParsedSubObject(__t4)
+
+        Dim __t5 As Global.System.Web.UI.WebControls.RadioButtonList
+        __t5 = Me.__BuildControlHideRSLControls()
+        __parser.AddParsedSubObject(__t5)
+
+        Dim __t6 As Global.System.Web.UI.LiteralControl
+        __t6 = Me.__BuildControl__control178()
+        __parser.AddParsedSubObject(__t6)
+
+        Dim __t7 As Global.System.Web.UI.WebControls.RadioButtonList
+        __t7 = Me.__BuildControlHideClientButtonsRemoteSites()
+        __parser.AddParsedSubObject(__t7)
+
+        Dim __t8 As Global.System.Web.UI.LiteralControl
+        __t8 = Me.__BuildControl__control182()
+        __parser.AddParsedSubObject(__t8)
+
+        Dim __t9 As Global.System.Web.UI.WebControls.LinkButton
+        __t9 = Me.__BuildControlRecordSesssionsButton()
+        __parser.AddParsedSubObject(__t9)
+
+        Dim __t10 As Global.System.Web.UI.LiteralControl
+        __t10 = Me.__BuildControl__control183()
+        __parser.AddParsedSubObject(__t10)
+
+        Dim __t11 As Global.System.Web.UI.WebControls.RadioButtonList
+        __t11 = Me.__BuildControlSessionRecordingWarning()
+        __parser.AddParsedSubObject(__t11)
+
+        Dim __t12 As Global.System.Web.UI.LiteralControl
+        __t12 = Me.__BuildControl__control187()
+        __parser.AddParsedSubObject(__t12)
+
+        Dim __t13 As Global.System.Web.UI.WebControls.LinkButton
+        __t13 = Me.__BuildControlRemoteSessioCredLinkButton()
+        __parser.AddParsedSubObject(__t13)
+
+        Dim __t14 As Global.System.Web.UI.LiteralControl
+        __t14 = Me.__BuildControl__control188()
+        __parser.AddParsedSubObject(__t14)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 45151, 4632, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control192() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                <!-- End of Remote Sessions Tab -->" & vbCrLf & vbCrLf & _
+            "                <!-- Beginning of Restricted Features Tab -->" & vbCrLf & _
+            "                ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49783, 136, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control193() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                    <div style=""padding: 10px;"">" & vbCrLf & _
+            "                    <br />" & vbCrLf & _
+            "                    The features below are restricted, and stay disabled until they are unlocked: generate a Request Code for the feature you need, then enter the Unlock Code you are given in the Unlock Feature section below." & vbCrLf & _
+            "                    <br /><br />" & vbCrLf & vbCrLf & _
+            "                        <fieldset style=""height: 100%;"">" & vbCrLf & _
+            "                            <legend class=""title"">Restricted Features</legend>" & vbCrLf & _
+            "                             <strong>Restricted Feature 1:</strong><br />" & vbCrLf & _
+            "                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+            "                                 <tr>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51688, 784, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control194() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                             Restricted Features are not available while FIPS Mode is enabled." & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52528, 155, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlFIPSAlert() As Global.System.Web.UI.WebControls.Panel
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.Panel
+        __ctrl = New Global.System.Web.UI.WebControls.Panel()
+
+        Me.FIPSAlert = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "FIPSAlert"
+        __ctrl.Visible = False
+        Dim __t As Global.System.Web.UI.LiteralControl
+        __t = Me.__BuildControl__control194()
+
+        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+
+        __parser.AddParsedSubObject(__t)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52472, 819, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control195() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 53291, 43, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control197() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+
+        __ctrl.Value = "True"
+
+        __ctrl.Text = "Yes"
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control198() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+
+        __ctrl.Value = "False"
+
+        __ctrl.Text = "No"
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub __BuildControl__control196(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
+
+        Dim listItem As Global.System.Web.UI.WebControls.ListItem
+
+        listItem = __BuildControl__control197()
+        __ctrl.Add(listItem)
+
+        listItem = __BuildControl__control198()
+        __ctrl.Add(listItem)
+
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlFeature1() As Global.System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList
+        __ctrl = New Global.System.Web.UI.WebControls.RadioButtonList()
+
+        Me.Feature1 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Feature1"
+        __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.Enabled = False
+        Me.__BuildControl__control196(__ctrl.Items)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 53334, 341, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control199() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                          ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 53675, 261, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlRequestCodeButton1() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton()
+
+        Me.RequestCodeButton1 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RequestCodeButton1"
+        __ctrl.CssClass = "stLink2"
+
+        __ctrl.Text = "Generate Request Code"
+        __ctrl.CausesValidation = False
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 53936, 145, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control200() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54081, 260, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlCode1() As Global.System.Web.UI.WebControls.TextBox
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.TextBox
+        __ctrl = New Global.System.Web.UI.WebControls.TextBox()
+
+        Me.Code1 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Code1"
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.MaxLength = 300
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54341, 83, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control201() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                 </tr>" & vbCrLf & _
+            "                             </table>" & vbCrLf & _
+            "                             " & vbCrLf & _
+            "                             <br /><br />" & vbCrLf & vbCrLf & _
+            "                             <strong>Restricted Feature 2:</strong><br />" & vbCrLf & _
+            "                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+            "                                 <tr>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54424, 504, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control203() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+
+        __ctrl.Value = "True"
+
+        __ctrl.Text = "Yes"
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control204() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+
+        __ctrl.Value = "False"
+
+        __ctrl.Text = "No"
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub __BuildControl__control202(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
+
+        Dim listItem As Global.System.Web.UI.WebControls.ListItem
+
+        listItem = __BuildControl__control203()
+        __ctrl.Add(listItem)
+
+        listItem = __BuildControl__control204()
+        __ctrl.Add(listItem)
+
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlFeature2() As Global.System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList
+        __ctrl = New Global.System.Web.UI.WebControls.RadioButtonList()
+
+        Me.Feature2 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Feature2"
+        __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.Enabled = False
+        Me.__BuildControl__control202(__ctrl.Items)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54928, 341, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control205() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                          ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 55269, 261, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlRequestCodeButton2() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton()
+
+        Me.RequestCodeButton2 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RequestCodeButton2"
+        __ctrl.CssClass = "stLink2"
+
+        __ctrl.Text = "Generate Request Code"
+        __ctrl.CausesValidation = False
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 55530, 145, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control206() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 55675, 260, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlCode2() As Global.System.Web.UI.WebControls.TextBox
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.TextBox
+        __ctrl = New Global.System.Web.UI.WebControls.TextBox()
+
+        Me.Code2 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Code2"
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.MaxLength = 300
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 55935, 83, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control207() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                 </tr>" & vbCrLf & _
+            "                             </table>" & vbCrLf & _
+            "                             " & vbCrLf & _
+            "                             <br /><br />" & vbCrLf & vbCrLf & _
+            "                             <strong>Restricted Feature 3:</strong><br />" & vbCrLf & _
+            "                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+            "                                 <tr>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56018, 504, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control209() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+
+        __ctrl.Value = "True"
+
+        __ctrl.Text = "Yes"
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control210() As Global.System.Web.UI.WebControls.ListItem
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.ListItem
+        __ctrl = New Global.System.Web.UI.WebControls.ListItem()
+
+        __ctrl.Value = "False"
+
+        __ctrl.Text = "No"
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Sub __BuildControl__control208(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
+
+        Dim listItem As Global.System.Web.UI.WebControls.ListItem
+
+        listItem = __BuildControl__control209()
+        __ctrl.Add(listItem)
+
+        listItem = __BuildControl__control210()
+        __ctrl.Add(listItem)
+
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlFeature3() As Global.System.Web.UI.WebControls.RadioButtonList
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.RadioButtonList
+        __ctrl = New Global.System.Web.UI.WebControls.RadioButtonList()
+
+        Me.Feature3 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Feature3"
+        __ctrl.RepeatDirection = Global.System.Web.UI.WebControls.RepeatDirection.Horizontal
+        __ctrl.Enabled = False
+        Me.__BuildControl__control208(__ctrl.Items)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56522, 341, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control211() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                          ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56863, 261, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlRequestCodeButton3() As Global.System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+        __ctrl = New Global.System.Web.UI.WebControls.LinkButton()
+
+        Me.RequestCodeButton3 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RequestCodeButton3"
+        __ctrl.CssClass = "stLink2"
+
+        __ctrl.Text = "Generate Request Code"
+        __ctrl.CausesValidation = False
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 57124, 145, False})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control212() As Global.System.Web.UI.LiteralControl
+
+        Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & _
+            "                                     </td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+            "                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
+            "                                         ")
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 57269, 260, True})
+
+        Return __ctrl
+
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlCode3() As Global.System.Web.UI.WebControls.TextBox
+
+        Dim __ctrl As Global.System.Web.UI.WebControls.TextBox
+        __ctrl = New Global.System.Web.UI.WebControls.TextBox()
+
+        Me.Code3 = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "Code3"
+        __ctrl.Width = New Global.System.Web.UI.WebControls.Unit(300.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.MaxLength = 300
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 57529, 83, False})
+
+        Return __ctrl
+
+    End Function
+
 End Class
 End Namespace

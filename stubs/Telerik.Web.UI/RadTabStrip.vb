@@ -1,0 +1,50 @@
+' Stand-in for the UI library's tab strip: it renders its tabs, the selected one marked.
+Namespace Telerik.Web.UI
+
+    Public Enum TabStripOrientation
+        HorizontalTop
+    End Enum
+
+    Public Class RadTab
+        Public Property Text As String
+    End Class
+
+    Public Class RadTabCollection
+        Inherits List(Of RadTab)
+    End Class
+
+    Public Class RadTabStrip
+        Inherits WebControl
+
+        Public Sub New()
+            MyBase.New(HtmlTextWriterTag.Div)
+        End Sub
+
+        Public Property Orientation As TabStripOrientation
+        Public Property MultiPageID As String
+        Public Property Skin As String
+        Public Property CausesValidation As Boolean
+        Public ReadOnly Property Tabs As New RadTabCollection()
+
+        Public Property SelectedIndex As Integer
+            Get
+                Return CInt(If(ViewState("SelectedIndex"), 0))
+            End Get
+            Set(value As Integer)
+                ViewState("SelectedIndex") = value
+            End Set
+        End Property
+
+        Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
+            writer.RenderBeginTag(HtmlTextWriterTag.Ul)
+            For i = 0 To Tabs.Count - 1
+                If i = SelectedIndex Then writer.AddAttribute(HtmlTextWriterAttribute.Class, "rtsSelected")
+                writer.RenderBeginTag(HtmlTextWriterTag.Li)
+                writer.WriteEncodedText(Tabs(i).Text)
+                writer.RenderEndTag()
+            Next
+            writer.RenderEndTag()
+        End Sub
+    End Class
+
+End Namespace
