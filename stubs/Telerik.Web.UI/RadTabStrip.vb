@@ -1,4 +1,5 @@
-' Stand-in for the UI library's tab strip: it renders its tabs, the selected one marked.
+' Stand-in for the UI library's tab strip: it renders its tabs, the selected one marked;
+' a click on a tab posts back and selects it, and the page view at its index in the multipage that MultiPageID names.
 Namespace Telerik.Web.UI
 
     Public Enum TabStripOrientation
@@ -15,6 +16,7 @@ Namespace Telerik.Web.UI
 
     Public Class RadTabStrip
         Inherits WebControl
+        Implements IPostBackEventHandler
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Div)
@@ -35,12 +37,20 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
+        Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
+            SelectedIndex = Integer.Parse(eventArgument)
+            DirectCast(NamingContainer.FindControl(MultiPageID), RadMultiPage).SelectedIndex = SelectedIndex
+        End Sub
+
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             writer.RenderBeginTag(HtmlTextWriterTag.Ul)
             For i = 0 To Tabs.Count - 1
                 If i = SelectedIndex Then writer.AddAttribute(HtmlTextWriterAttribute.Class, "rtsSelected")
                 writer.RenderBeginTag(HtmlTextWriterTag.Li)
+                writer.AddAttribute(HtmlTextWriterAttribute.Href, Page.ClientScript.GetPostBackClientHyperlink(Me, i.ToString()))
+                writer.RenderBeginTag(HtmlTextWriterTag.A)
                 writer.WriteEncodedText(Tabs(i).Text)
+                writer.RenderEndTag()
                 writer.RenderEndTag()
             Next
             writer.RenderEndTag()
