@@ -5,14 +5,14 @@ Namespace Telerik.Web.UI
         Inherits Control
     End Class
 
-    Public Class RadMultiPage
+    ' A div whose SelectedIndex is kept in view state, so that it lasts across postbacks.
+    Public MustInherit Class SelectingControl
         Inherits WebControl
 
-        Public Sub New()
+        Protected Sub New()
             MyBase.New(HtmlTextWriterTag.Div)
         End Sub
 
-        ' Kept in view state, so that it lasts across postbacks.
         Public Property SelectedIndex As Integer
             Get
                 Return CInt(If(ViewState("SelectedIndex"), 0))
@@ -21,6 +21,10 @@ Namespace Telerik.Web.UI
                 ViewState("SelectedIndex") = value
             End Set
         End Property
+    End Class
+
+    Public Class RadMultiPage
+        Inherits SelectingControl
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             Dim views = Controls.OfType(Of RadPageView)().ToList()

@@ -15,27 +15,14 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class RadTabStrip
-        Inherits WebControl
+        Inherits SelectingControl
         Implements IPostBackEventHandler
-
-        Public Sub New()
-            MyBase.New(HtmlTextWriterTag.Div)
-        End Sub
 
         Public Property Orientation As TabStripOrientation
         Public Property MultiPageID As String
         Public Property Skin As String
         Public Property CausesValidation As Boolean
         Public ReadOnly Property Tabs As New RadTabCollection()
-
-        Public Property SelectedIndex As Integer
-            Get
-                Return CInt(If(ViewState("SelectedIndex"), 0))
-            End Get
-            Set(value As Integer)
-                ViewState("SelectedIndex") = value
-            End Set
-        End Property
 
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
             SelectedIndex = Integer.Parse(eventArgument)
