@@ -24,7 +24,7 @@ http {
     server {
         listen 127.0.0.1:$PORT;
         root $SRC;
-        location ~ \.(aspx|axd)\$ {
+        location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
             fastcgi_param PATH_INFO "";

@@ -1,6 +1,6 @@
 ' What a browser does with the page: loads it, and posts its form back as __doPostBack does.
 Public Class Browser
-    Private Shared ReadOnly Url As String = If(Environment.GetEnvironmentVariable("FEATURE_ACCESS_URL"), "http://127.0.0.1:8080/admin/featureaccess/Default.aspx")
+    Public Shared ReadOnly Url As String = If(Environment.GetEnvironmentVariable("FEATURE_ACCESS_URL"), "http://127.0.0.1:8080/admin/featureaccess/Default.aspx")
     Private ReadOnly client As New HttpClient()
 
     Public Property Html As String

@@ -25,6 +25,16 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub HostLeavesTheSiteFilesToASPNETWhichRefusesThem()
+        Dim client As New HttpClient()
+
+        For Each path In {"/web.config", "/admin/featureaccess/Default.aspx.vb"}
+            Assert.Equal(Net.HttpStatusCode.Forbidden, client.GetAsync(New Uri(New Uri(Browser.Url), path)).Result.StatusCode)
+        Next
+        Assert.Equal(Net.HttpStatusCode.OK, client.GetAsync(New Uri(New Uri(Browser.Url), "/images/red-info-16.png")).Result.StatusCode)
+    End Sub
+
+    <Fact>
     Public Sub EachTabShowsItsOwnView()
         Dim page As New Browser()
 
