@@ -14,7 +14,6 @@ pid $RUN/nginx.pid;
 error_log stderr;
 events {}
 http {
-    include /etc/nginx/mime.types;
     access_log off;
     client_body_temp_path $RUN/body;
     fastcgi_temp_path $RUN/fastcgi;
