@@ -12,14 +12,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control103() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 26533
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -36,14 +35,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control103()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 26441
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -52,14 +50,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control104() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 26565
         traceData(3) = 387
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -73,14 +70,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image36"
         img.ImageUrl = "~/images/black-preferences-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 26952
         traceData(3) = 108
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -89,14 +85,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control105() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Preferences Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 27060
         traceData(3) = 123
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -105,14 +100,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control106() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 27275
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -129,14 +123,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control106()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 27183
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -145,14 +138,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control107() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 27307
         traceData(3) = 588
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -166,14 +158,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image4"
         img.ImageUrl = "~/images/black-membership-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 27895
         traceData(3) = 106
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -182,14 +173,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control108() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Address Book</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 28001
         traceData(3) = 151
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -198,14 +188,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control109() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 28244
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -222,14 +211,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control109()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 28152
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -238,14 +226,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control110() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                         <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 28276
         traceData(3) = 266
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -259,14 +246,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image26"
         img.ImageUrl = "~/images/black-preferences-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 28542
         traceData(3) = 108
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -275,14 +261,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control111() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Preferences</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 28650
         traceData(3) = 171
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -291,14 +276,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control112() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 28913
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -315,14 +299,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control112()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 28821
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -331,14 +314,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control113() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 28945
         traceData(3) = 244
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -352,14 +334,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image19"
         img.ImageUrl = "~/images/black-email-templates-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 29189
         traceData(3) = 112
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -368,14 +349,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control114() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Email Notifications</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 29301
         traceData(3) = 158
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -384,14 +364,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control115() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 29551
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -408,14 +387,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control115()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 29459
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -424,14 +402,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control116() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 29583
         traceData(3) = 387
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -445,14 +422,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image37"
         img.ImageUrl = "~/images/black-help-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 29970
         traceData(3) = 101
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -461,14 +437,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control117() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Help Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 30071
         traceData(3) = 116
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -477,14 +452,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control118() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 30279
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -501,14 +475,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control118()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 30187
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -517,14 +490,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control119() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                         <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 30311
         traceData(3) = 589
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -538,14 +510,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image39"
         img.ImageUrl = "~/images/black-chrome-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 30900
         traceData(3) = 103
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -554,14 +525,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control120() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Browser Extension Manual</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 31003
         traceData(3) = 163
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -570,14 +540,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control121() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 31258
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -594,14 +563,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control121()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 31166
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -610,14 +578,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control122() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 31290
         traceData(3) = 265
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -631,14 +598,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image28"
         img.ImageUrl = "~/images/black-guided-tour-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 31555
         traceData(3) = 108
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -647,14 +613,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control123() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Guided Tour</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 31663
         traceData(3) = 171
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -663,14 +628,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control124() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 31926
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -687,14 +651,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control124()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 31834
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -703,14 +666,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control125() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 31958
         traceData(3) = 244
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -724,14 +686,13 @@ Partial Public Class admin_featureaccess_default_aspx
         img.ID = "Image29"
         img.ImageUrl = "~/images/black-mobile-16.png"
         img.ImageAlign = ImageAlign.Baseline
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = img
         traceData(1) = Nothing
         traceData(2) = 32202
         traceData(3) = 103
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = img
         Return result
     End Function
@@ -740,14 +701,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control126() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Mobile Client Manual</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 32305
         traceData(3) = 159
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -756,14 +716,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control127() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 32556
         traceData(3) = 15
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -780,14 +739,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As LiteralControl = __BuildControl__control127()
         Dim parser As IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 32464
         traceData(3) = 124
         traceData(4) = False
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -796,14 +754,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control128() As LiteralControl
         Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim owner As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 32588
         traceData(3) = 265
         traceData(4) = True
-        owner.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function

@@ -9,14 +9,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control77() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    " & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 19856
         traceData(3) = 647
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -30,14 +29,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image21"
         image.ImageUrl = "~/images/black-discover-hosts-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 20503
         traceData(3) = 111
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -46,14 +44,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control78() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Account Discovery</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 20614
         traceData(3) = 177
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -62,14 +59,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control79() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 20883
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -86,14 +82,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control79()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 20791
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -102,14 +97,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control80() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 20915
         traceData(3) = 244
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -123,14 +117,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image8"
         image.ImageUrl = "~/images/black-discover-hosts-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 21159
         traceData(3) = 110
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -139,14 +132,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control81() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Have I Been Pwned Password Check</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 21269
         traceData(3) = 171
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -155,14 +147,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control82() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 21532
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -179,14 +170,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control82()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 21440
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -195,14 +185,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control83() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 21564
         traceData(3) = 265
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -216,14 +205,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image3"
         image.ImageUrl = "~/images/black-password-generators-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 21829
         traceData(3) = 115
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -232,14 +220,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control84() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Password Generator</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 21944
         traceData(3) = 178
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -248,14 +235,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control85() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 22214
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -272,14 +258,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control85()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 22122
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -288,14 +273,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control86() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 22246
         traceData(3) = 244
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -309,14 +293,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image18"
         image.ImageUrl = "~/images/black-pending-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 22490
         traceData(3) = 104
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -325,14 +308,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control87() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Password Resets In Progress</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 22594
         traceData(3) = 166
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -341,14 +323,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control88() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 22852
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -365,14 +346,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control88()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 22760
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -381,14 +361,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control89() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 22884
         traceData(3) = 265
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -402,14 +381,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image17"
         image.ImageUrl = "~/images/black-self-destruct-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 23149
         traceData(3) = 110
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -418,14 +396,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control90() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Self Destruct Message</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 23259
         traceData(3) = 181
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -434,14 +411,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control91() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 23532
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -458,14 +434,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control91()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 23440
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -474,14 +449,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control92() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 23564
         traceData(3) = 387
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -495,14 +469,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image35"
         image.ImageUrl = "~/images/black-reporting-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 23951
         traceData(3) = 106
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -511,14 +484,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control93() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Reports Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 24057
         traceData(3) = 119
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -527,14 +499,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control94() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 24268
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -551,14 +522,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control94()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 24176
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -567,14 +537,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control95() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                           <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 24300
         traceData(3) = 591
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -588,14 +557,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image23"
         image.ImageUrl = "~/images/black-auditing-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 24891
         traceData(3) = 105
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -604,14 +572,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control96() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Auditing</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 24996
         traceData(3) = 147
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -620,14 +587,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control97() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 25235
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -644,14 +610,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control97()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 25143
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -660,14 +625,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control98() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 25267
         traceData(3) = 265
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -681,14 +645,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image24"
         image.ImageUrl = "~/images/black-reporting-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 25532
         traceData(3) = 106
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -697,14 +660,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control99() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Auditing Graphs</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 25638
         traceData(3) = 175
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -713,14 +675,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control100() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 25905
         traceData(3) = 15
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -737,14 +698,13 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim literal As System.Web.UI.LiteralControl = __BuildControl__control100()
         Dim parser As System.Web.UI.IParserAccessor = button
         parser.AddParsedSubObject(literal)
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = button
         traceData(1) = Nothing
         traceData(2) = 25813
         traceData(3) = 124
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = button
         Return result
     End Function
@@ -753,14 +713,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control101() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 25937
         traceData(3) = 244
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
@@ -774,14 +733,13 @@ Partial Public Class admin_featureaccess_default_aspx
         image.ID = "Image25"
         image.ImageUrl = "~/images/black-history-16.png"
         image.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = image
         traceData(1) = Nothing
         traceData(2) = 26181
         traceData(3) = 104
         traceData(4) = False
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = image
         Return result
     End Function
@@ -790,14 +748,13 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control102() As System.Web.UI.LiteralControl
         Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Scheduled Reports</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
-        Dim page As admin_featureaccess_default_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
         traceData(1) = Nothing
         traceData(2) = 26285
         traceData(3) = 156
         traceData(4) = True
-        page.__PageInspector_SetTraceData(traceData)
+        __PageInspector_SetTraceData(traceData)
         result = literal
         Return result
     End Function
