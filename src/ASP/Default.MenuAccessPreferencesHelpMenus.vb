@@ -10,7 +10,6 @@ Partial Public Class admin_featureaccess_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control103() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -19,13 +18,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton18() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton18 = button
         button.ApplyStyleSheetSkin(Me)
@@ -42,13 +39,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control104() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -57,13 +52,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 387
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage36() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image36 = img
         img.ApplyStyleSheetSkin(Me)
@@ -77,13 +70,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 108
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control105() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Preferences Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -92,13 +83,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 123
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control106() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -107,13 +96,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton28() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton28 = button
         button.ApplyStyleSheetSkin(Me)
@@ -130,13 +117,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control107() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -145,13 +130,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 588
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage4() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image4 = img
         img.ApplyStyleSheetSkin(Me)
@@ -165,13 +148,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 106
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control108() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Address Book</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -180,13 +161,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 151
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control109() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -195,13 +174,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton15() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton15 = button
         button.ApplyStyleSheetSkin(Me)
@@ -218,13 +195,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control110() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                         <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -233,13 +208,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 266
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage26() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image26 = img
         img.ApplyStyleSheetSkin(Me)
@@ -253,13 +226,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 108
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control111() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Preferences</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -268,13 +239,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 171
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control112() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -283,13 +252,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton30() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton30 = button
         button.ApplyStyleSheetSkin(Me)
@@ -306,13 +273,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control113() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -321,13 +286,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 244
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage19() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image19 = img
         img.ApplyStyleSheetSkin(Me)
@@ -341,13 +304,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 112
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control114() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Email Notifications</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -356,13 +317,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 158
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control115() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -371,13 +330,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton23() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton23 = button
         button.ApplyStyleSheetSkin(Me)
@@ -394,13 +351,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control116() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -409,13 +364,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 387
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage37() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image37 = img
         img.ApplyStyleSheetSkin(Me)
@@ -429,13 +382,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 101
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control117() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Help Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -444,13 +395,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 116
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control118() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -459,13 +408,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton29() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton29 = button
         button.ApplyStyleSheetSkin(Me)
@@ -482,13 +429,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control119() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                         <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -497,13 +442,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 589
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage39() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image39 = img
         img.ApplyStyleSheetSkin(Me)
@@ -517,13 +460,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 103
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control120() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Browser Extension Manual</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -532,13 +473,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 163
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control121() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -547,13 +486,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton36() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton36 = button
         button.ApplyStyleSheetSkin(Me)
@@ -570,13 +507,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control122() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -585,13 +520,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 265
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage28() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image28 = img
         img.ApplyStyleSheetSkin(Me)
@@ -605,13 +538,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 108
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control123() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Guided Tour</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -620,13 +551,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 171
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control124() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -635,13 +564,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton32() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton32 = button
         button.ApplyStyleSheetSkin(Me)
@@ -658,13 +585,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control125() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -673,13 +598,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 244
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage29() As Image
-        Dim result As Image
         Dim img As Image = New Image()
         Image29 = img
         img.ApplyStyleSheetSkin(Me)
@@ -693,13 +616,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 103
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control126() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("&nbsp;Mobile Client Manual</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -708,13 +629,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 159
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control127() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -723,13 +642,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton33() As LinkButton
-        Dim result As LinkButton
         Dim button As LinkButton = New LinkButton()
         LinkButton33 = button
         button.ApplyStyleSheetSkin(Me)
@@ -746,13 +663,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control128() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -761,8 +676,7 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 265
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
 End Class

@@ -7,7 +7,6 @@ Partial Public Class admin_featureaccess_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control77() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    " & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -16,13 +15,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 647
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage21() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image21 = image
         image.ApplyStyleSheetSkin(Me)
@@ -36,13 +33,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 111
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control78() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Account Discovery</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -51,13 +46,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 177
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control79() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -66,13 +59,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton14() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton14 = button
         button.ApplyStyleSheetSkin(Me)
@@ -89,13 +80,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control80() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -104,13 +93,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 244
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage8() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image8 = image
         image.ApplyStyleSheetSkin(Me)
@@ -124,13 +111,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 110
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control81() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Have I Been Pwned Password Check</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -139,13 +124,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 171
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control82() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -154,13 +137,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton24() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton24 = button
         button.ApplyStyleSheetSkin(Me)
@@ -177,13 +158,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control83() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -192,13 +171,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 265
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage3() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image3 = image
         image.ApplyStyleSheetSkin(Me)
@@ -212,13 +189,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 115
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control84() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Password Generator</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -227,13 +202,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 178
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control85() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -242,13 +215,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton10() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton10 = button
         button.ApplyStyleSheetSkin(Me)
@@ -265,13 +236,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control86() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -280,13 +249,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 244
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage18() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image18 = image
         image.ApplyStyleSheetSkin(Me)
@@ -300,13 +267,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 104
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control87() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Password Resets In Progress</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -315,13 +280,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 166
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control88() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -330,13 +293,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton22() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton22 = button
         button.ApplyStyleSheetSkin(Me)
@@ -353,13 +314,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control89() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -368,13 +327,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 265
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage17() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image17 = image
         image.ApplyStyleSheetSkin(Me)
@@ -388,13 +345,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 110
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control90() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Self Destruct Message</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -403,13 +358,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 181
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control91() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -418,13 +371,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton12() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton12 = button
         button.ApplyStyleSheetSkin(Me)
@@ -441,13 +392,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control92() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -456,13 +405,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 387
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage35() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image35 = image
         image.ApplyStyleSheetSkin(Me)
@@ -476,13 +423,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 106
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control93() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Reports Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -491,13 +436,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 119
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control94() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -506,13 +449,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton27() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton27 = button
         button.ApplyStyleSheetSkin(Me)
@@ -529,13 +470,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control95() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("</td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 330px;"">Menu</td>" & vbCrLf & "                                            <td style=""width: 125px;""></td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                           <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -544,13 +483,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 591
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage23() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image23 = image
         image.ApplyStyleSheetSkin(Me)
@@ -564,13 +501,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 105
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control96() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Auditing</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -579,13 +514,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 147
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control97() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -594,13 +527,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton16() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton16 = button
         button.ApplyStyleSheetSkin(Me)
@@ -617,13 +548,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control98() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -632,13 +561,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 265
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage24() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image24 = image
         image.ApplyStyleSheetSkin(Me)
@@ -652,13 +579,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 106
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control99() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Auditing Graphs</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -667,13 +592,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 175
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control100() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Set Permissions")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -682,13 +605,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 15
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlLinkButton17() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         LinkButton17 = button
         button.ApplyStyleSheetSkin(Me)
@@ -705,13 +626,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 124
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control101() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -720,13 +639,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 244
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlImage25() As System.Web.UI.WebControls.Image
-        Dim result As System.Web.UI.WebControls.Image
         Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
         Image25 = image
         image.ApplyStyleSheetSkin(Me)
@@ -740,13 +657,11 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 104
         traceData(4) = False
         __PageInspector_SetTraceData(traceData)
-        result = image
-        Return result
+        Return image
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control102() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("&nbsp;Scheduled Reports</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = literal
@@ -755,8 +670,7 @@ Partial Public Class admin_featureaccess_default_aspx
         traceData(3) = 156
         traceData(4) = True
         __PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
 End Class
