@@ -449,7 +449,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __parser.AddParsedSubObject(href72)
 
         Me.__PageInspector_SetTraceData(New Object() {Me.MenuAccessPage, Nothing, 11392, 26182, False})
-        __ctrl = Me.MenuAccessPage
         Return __ctrl
 
     End Function
@@ -508,7 +507,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.Text = "Set Permissions"
         __ctrl.CausesValidation = False
         Me.__PageInspector_SetTraceData(New Object() {Me.LinkButton21, Nothing, 38404, 133, False})
-        __ctrl = Me.LinkButton21
         Return __ctrl
 
     End Function
@@ -557,7 +555,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __parser.AddParsedSubObject(href2)
 
         Me.__PageInspector_SetTraceData(New Object() {Me.MiscellaneousPage, Nothing, 37700, 988, False})
-        __ctrl = Me.MiscellaneousPage
         Return __ctrl
 
     End Function
@@ -616,7 +613,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.Text = "Set Permissions"
         __ctrl.CausesValidation = False
         Me.__PageInspector_SetTraceData(New Object() {Me.CreateSharedPasswordListsInPasswordsHomeButton, Nothing, 39566, 167, False})
-        __ctrl = Me.CreateSharedPasswordListsInPasswordsHomeButton
         Return __ctrl
 
     End Function
@@ -658,7 +654,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.Text = "Set Permissions"
         __ctrl.CausesValidation = False
         Me.__PageInspector_SetTraceData(New Object() {Me.CreatePrivatePasswordListsInPasswordsHomeButton, Nothing, 40066, 168, False})
-        __ctrl = Me.CreatePrivatePasswordListsInPasswordsHomeButton
         Return __ctrl
 
     End Function
@@ -700,7 +695,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.Text = "Set Drag-N-Drop Permissions"
         __ctrl.CausesValidation = False
         Me.__PageInspector_SetTraceData(New Object() {Me.DragNDropButton, Nothing, 40597, 148, False})
-        __ctrl = Me.DragNDropButton
         Return __ctrl
 
     End Function
@@ -743,7 +737,6 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.Text = "Use Add Password List Wizard"
         __ctrl.CausesValidation = False
         Me.__PageInspector_SetTraceData(New Object() {Me.WizardButton, Nothing, 41076, 146, False})
-        __ctrl = Me.WizardButton
         Return __ctrl
 
     End Function
