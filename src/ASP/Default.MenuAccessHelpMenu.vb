@@ -37,7 +37,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control130()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 33132, 124, False})
         Return ctrl
@@ -85,7 +85,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control133()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 33781, 124, False})
         Return ctrl
@@ -133,7 +133,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control136()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 34459, 124, False})
         Return ctrl
@@ -181,7 +181,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control139()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 35108, 124, False})
         Return ctrl
@@ -229,7 +229,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control142()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 35778, 124, False})
         Return ctrl
@@ -277,7 +277,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control145()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 36410, 124, False})
         Return ctrl
@@ -325,7 +325,7 @@ Partial Public Class admin_featureaccess_default_aspx
         ctrl.CssClass = "stLink"
         ctrl.CausesValidation = False
         Dim literal As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control148()
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(literal)
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 37108, 124, False})
         Return ctrl

@@ -19,7 +19,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.ID = "MenuAccessPage"
 
         Dim href1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control41
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(href1)
 
         Dim eb1 As Global.System.Web.UI.WebControls.RadioButtonList = Me.__BuildControlDisableMenusWithNoAccess
@@ -545,7 +545,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.ID = "MiscellaneousPage"
 
         Dim href1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control151
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(href1)
 
         Dim lb1 As Global.System.Web.UI.WebControls.LinkButton = Me.__BuildControlLinkButton21

@@ -51,7 +51,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control52)
 
@@ -145,7 +145,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control55)
 
@@ -239,7 +239,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control58)
 
@@ -333,7 +333,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control61)
 
@@ -427,7 +427,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control64)
 
@@ -521,7 +521,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control67)
 
@@ -615,7 +615,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control70)
 
@@ -709,7 +709,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control73)
 
@@ -803,7 +803,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = false
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(Me.__BuildControl__control76)
 

@@ -8,7 +8,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
     Public Sub New()
         MyBase.New()
-        CType(Me, System.Web.UI.TemplateControl).AppRelativeVirtualPath = "~/admin/featureaccess/Default.aspx"
+        Me.AppRelativeVirtualPath = "~/admin/featureaccess/Default.aspx"
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -20,7 +20,7 @@ Partial Public Class admin_featureaccess_default_aspx
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Sub __BuildControlTree(ByVal __ctrl As admin_featureaccess_default_aspx)
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control1()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlHead = Me.__BuildControlHead1()
         __parser.AddParsedSubObject(__ctrl2)
@@ -42,7 +42,7 @@ Partial Public Class admin_featureaccess_default_aspx
         Me.form1 = __ctrl
         __ctrl.ID = "form1"
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control8()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As Telerik.Web.UI.RadScriptManager = Me.__BuildControlRadScriptManager1()
         __parser.AddParsedSubObject(__ctrl2)
@@ -127,7 +127,7 @@ Partial Public Class admin_featureaccess_default_aspx
         Me.Head1 = __ctrl
         __ctrl.ID = "Head1"
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control2()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlLink = Me.__BuildControl__control3()
         __parser.AddParsedSubObject(__ctrl2)
@@ -453,7 +453,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "APIKeyPage"
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control25()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As System.Web.UI.WebControls.LinkButton = Me.__BuildControlAPIPermissionsButton()
         __parser.AddParsedSubObject(__ctrl2)
@@ -520,7 +520,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "FolderOptionsPage"
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control32()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As System.Web.UI.WebControls.LinkButton = Me.__BuildControlCreateFoldersInPasswordsHomeButton()
         __parser.AddParsedSubObject(__ctrl2)
@@ -631,7 +631,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "HostsPage"
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control35()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As System.Web.UI.WebControls.LinkButton = Me.__BuildControlHostsTabPermissionsButton()
         __parser.AddParsedSubObject(__ctrl2)
@@ -786,7 +786,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl.CssClass = "stLink"
         __ctrl.CausesValidation = False
         Dim __ctrl1 As System.Web.UI.LiteralControl = Me.__BuildControl__control49()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 13677, 123, False})
         Return __ctrl

@@ -215,12 +215,12 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadPageView()
 
         Me.PasswordListOptionsPage = __ctrl
-        CType(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Global.System.Web.UI.Control).ID = "PasswordListOptionsPage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "PasswordListOptionsPage"
         Dim __t As Global.System.Web.UI.LiteralControl
         __t = Me.__BuildControl__control154()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__t)
 
@@ -373,12 +373,12 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadPageView()
 
         Me.PasswordResetPage = __ctrl
-        CType(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Global.System.Web.UI.Control).ID = "PasswordResetPage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "PasswordResetPage"
         Dim __t As Global.System.Web.UI.LiteralControl
         __t = Me.__BuildControl__control169()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__t)
 
@@ -813,12 +813,12 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New Global.Telerik.Web.UI.RadPageView()
 
         Me.RemoteSessionsPage = __ctrl
-        CType(__ctrl, Global.System.Web.UI.Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Global.System.Web.UI.Control).ID = "RemoteSessionsPage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RemoteSessionsPage"
         Dim __t As Global.System.Web.UI.LiteralControl
         __t = Me.__BuildControl__control172()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__t)
 
@@ -949,7 +949,7 @@ Partial Public Class admin_featureaccess_default_aspx
         Dim __t As Global.System.Web.UI.LiteralControl
         __t = Me.__BuildControl__control194()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(__t)
 
