@@ -463,7 +463,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control150() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <!-- End of Menu Access Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <!-- Beginning of Miscellaneous Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                <!-- End of Menu Access Tab -->" & vbCrLf & vbCrLf & "                <!-- Beginning of Miscellaneous Tab -->" & vbCrLf & "                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37574, 126, True})
 
@@ -480,8 +480,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control151() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        Please select which users have access to various Miscellaneous features below." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         <fieldset style=""height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <legend class=""title"">Manage Global Contacts</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <strong>Use the 'Set Permissions' button below to specify which users are " & _
-            "allowed to manage 'Global' contacts for the Address Book feature:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                    <div style=""padding: 10px;"">" & vbCrLf & "                    <br />" & vbCrLf & "                        Please select which users have access to various Miscellaneous features below." & vbCrLf & "                        <br /><br />" & vbCrLf & vbCrLf & "                         <fieldset style=""height: 100%;"">" & vbCrLf & "                            <legend class=""title"">Manage Global Contacts</legend>" & vbCrLf & "                             " & vbCrLf & "                            <strong>Use the 'Set Permissions' button below to specify which users are " & _
+            "allowed to manage 'Global' contacts for the Address Book feature:</strong>" & vbCrLf & "                            <br /><br />" & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37759, 645, True})
 
@@ -521,7 +521,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control152() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            <br /><br />" & vbCrLf & vbCrLf & "                        </fieldset>" & vbCrLf & vbCrLf & "                    </div>" & vbCrLf & "                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38537, 129, True})
 
@@ -569,7 +569,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control153() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <!-- End of Miscellaneous Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <!-- Beginning of Password List Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                <!-- End of Miscellaneous Tab -->" & vbCrLf & vbCrLf & "                <!-- Beginning of Password List Options Tab -->" & vbCrLf & "                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38688, 136, True})
 
@@ -586,8 +586,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control154() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div style=""padding: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Please select which users have access to various Password List features below." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        <fieldset style=""height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <legend class=""title"">Password List Features</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <strong>Use the 'Set Permissions' button below to specify which users are all" & _
-            "owed to create Shared Password Lists in the root of Passwords Home:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <div style=""padding: 10px;"">" & vbCrLf & "                        <br />" & vbCrLf & "                         Please select which users have access to various Password List features below." & vbCrLf & "                        <br /><br />" & vbCrLf & "                        " & vbCrLf & "                        <fieldset style=""height: 100%;"">" & vbCrLf & vbCrLf & "                            <legend class=""title"">Password List Features</legend>" & vbCrLf & "                        " & vbCrLf & "                            <strong>Use the 'Set Permissions' button below to specify which users are all" & _
+            "owed to create Shared Password Lists in the root of Passwords Home:</strong>" & vbCrLf & "                            <br /><br />" & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38889, 677, True})
 
@@ -627,8 +627,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control155() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                             <strong>Use the 'Set Permissions' button below to spe" & _
-            "cify which users are allowed to create Private Password Lists in the root of Passwords Home:</strong>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        " & vbCrLf & "                            <br /><br /><br />" & vbCrLf & vbCrLf & "                             <strong>Use the 'Set Permissions' button below to spe" & _
+            "cify which users are allowed to create Private Password Lists in the root of Passwords Home:</strong>" & vbCrLf & "                            <br /><br />" & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39733, 333, True})
 
@@ -668,8 +668,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control156() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <strong>Specify which users are allowed to Drag-N-Drop Password Lists around in the Navigation T" & _
-            "ree:</strong>&nbsp;(this assumes they have the required permissions on the Password List)<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        " & vbCrLf & "                            <br /><br /><br />" & vbCrLf & vbCrLf & "                            <strong>Specify which users are allowed to Drag-N-Drop Password Lists around in the Navigation T" & _
+            "ree:</strong>&nbsp;(this assumes they have the required permissions on the Password List)<br />" & vbCrLf & "                            <br />" & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 40234, 363, True})
 
@@ -709,9 +709,9 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control157() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br /><br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <strong>Specify which users are to use the Add Password List Wizard:</strong>&nbsp;(this" & _
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                            <br /><br /><br />" & vbCrLf & vbCrLf & "                            <strong>Specify which users are to use the Add Password List Wizard:</strong>&nbsp;(this" & _
             " is not applicable if a User Account Policy is forcing the use of Password List" & _
-            " settings)<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+            " settings)<br />" & vbCrLf & "                            <br />" & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 40745, 331, True})
 

@@ -12,7 +12,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control51() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Add Private Password List</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Add Private Password List</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 14178, 185, True)
         Return __ctrl
@@ -69,7 +69,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control53() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 14486, 244, True)
         Return __ctrl
@@ -106,7 +106,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control54() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Add Shared Password List</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Add Shared Password List</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 14843, 163, True)
         Return __ctrl
@@ -163,7 +163,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control56() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 15129, 265, True)
         Return __ctrl
@@ -200,7 +200,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control57() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Administer Bulk Permissions</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Administer Bulk Permissions</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 15506, 187, True)
         Return __ctrl
@@ -257,7 +257,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control59() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 15816, 244, True)
         Return __ctrl
@@ -294,7 +294,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control60() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Expiring Passwords Calendar</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Expiring Passwords Calendar</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 16164, 166, True)
         Return __ctrl
@@ -351,7 +351,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control62() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 16453, 265, True)
         Return __ctrl
@@ -388,7 +388,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control63() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Password List Templates</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Password List Templates</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 16838, 183, True)
         Return __ctrl
@@ -445,7 +445,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control65() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 17144, 244, True)
         Return __ctrl
@@ -482,7 +482,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control66() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Pending Access Requests</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Pending Access Requests</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 17499, 162, True)
         Return __ctrl
@@ -539,7 +539,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control68() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 17784, 265, True)
         Return __ctrl
@@ -576,7 +576,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control69() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Request Access to Passwords</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Request Access to Passwords</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 18160, 187, True)
         Return __ctrl
@@ -633,7 +633,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control71() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 18470, 244, True)
         Return __ctrl
@@ -670,7 +670,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control72() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Toggle All Password Lists Visibility</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Toggle All Password Lists Visibility</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                ")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 18828, 175, True)
         Return __ctrl
@@ -727,7 +727,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control74() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""width: 350px;""><div class=""title"">")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & vbCrLf & "                                    <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td style=""width: 350px;""><div class=""title"">")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 19126, 387, True)
         Return __ctrl
@@ -764,7 +764,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control75() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Tools Menu</div></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""width: 125px; padding-top: 7px;"">")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;Tools Menu</div></td>" & vbCrLf & "                                            <td style=""width: 125px; padding-top: 7px;"">")
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 19615, 117, True)
         Return __ctrl
